@@ -6,6 +6,7 @@ Module Example
 	Sub Main()
 		Dim Splash As ISplashLicClient150 = CreateObject("DorsaVia.SplashLicClient.150")
 		Splash.CdProduct("GEO", 3, "ENG")
+		Splash.Font("Arial", 1, 8)
 		Splash.LabelVersion = "Version 15.0"
 		Splash.ValueVersion = "15.0"
 		Splash.LabelCopyrights = "Copyright © 2026 DorsaVia"

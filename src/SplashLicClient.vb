@@ -14,7 +14,14 @@ ClassInterface(ClassInterfaceType.None)> Partial Public Class SplashLicClient150
    ''' the COM interface asks for.
    ''' </summary>
    Public Shadows Function Font(ByVal FontName As String, ByVal FontCharset As Integer, ByVal FontSize As Integer) As Object Implements ISplashLicClient150.Font
-
+	   Dim Ctl As System.Windows.Forms.Control
+	   ' Each label gets the new face, size and charset but keeps its own style.
+	   For Each Ctl In Me.Panel2.Controls
+		   If TypeOf Ctl Is System.Windows.Forms.Label Then
+			   Ctl.Font = New System.Drawing.Font(FontName, FontSize, Ctl.Font.Style, System.Drawing.GraphicsUnit.Point, FontCharset)
+		   End If
+	   Next
+	   Font = New System.Drawing.Font(FontName, FontSize, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, FontCharset)
    End Function
 
    ''' <summary>

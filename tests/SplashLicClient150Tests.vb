@@ -50,4 +50,17 @@ Public Class SplashLicClient150Tests
 		Assert.False(Find("vlVersion").Visible)
 	End Sub
 
+	<Fact>
+	Public Sub FontPutsFaceSizeAndCharsetOnEveryLabelAndKeepsItsStyle()
+		Dim Result As System.Drawing.Font = Splash.Font("Courier New", 161, 10)
+		Assert.Equal(10.0!, Result.SizeInPoints)
+		For i As Integer = 1 To 4
+			For Each Name As String In {"lbl" & i & "Client", "lbl" & i & "Distrib"}
+				Assert.Equal(10.0!, Find(Name).Font.SizeInPoints)
+				Assert.Equal(161, CInt(Find(Name).Font.GdiCharSet))
+			Next
+		Next
+		Assert.True(Find("lblVersion").Font.Bold)
+	End Sub
+
 End Class
