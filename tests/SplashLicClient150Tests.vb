@@ -37,14 +37,14 @@ Public Class SplashLicClient150Tests
 			{"Label4Client", "lbl4Client"}, {"LabelInstallBy", "lblInstallBy"}, {"Label1Distrib", "lbl1Distrib"}, {"Label2Distrib", "lbl2Distrib"}, _
 			{"Label3Distrib", "lbl3Distrib"}, {"Label4Distrib", "lbl4Distrib"}, {"LabelDateVal", "lblDateVal"}, {"ValueDateVal", "vlDateVal"}, _
 			{"LabelNumLicence", "lblNumLicence"}, {"ValueNumLicence", "vlNumLicence"}}
+		Splash.Label4Client = ""
+		Assert.Equal("", Find("lbl4Client").Text)
+		Assert.True(Find("lbl4Client").Visible)
 		For i As Integer = 0 To Labels.GetUpperBound(0)
 			CallByName(Splash, Labels(i, 0), CallType.Let, "Text " & i)
 			Assert.Equal("Text " & i, Find(Labels(i, 1)).Text)
 			Assert.True(Find(Labels(i, 1)).Visible, Labels(i, 1))
 		Next
-		Splash.Label4Client = ""
-		Assert.Equal("", Find("lbl4Client").Text)
-		Assert.True(Find("lbl4Client").Visible)
 		Splash.ValueVersion = "15.0"
 		Assert.Equal("15.0", Find("vlVersion").Text)
 		Assert.False(Find("vlVersion").Visible)
