@@ -31,15 +31,7 @@ ClassInterface(ClassInterfaceType.None)> Partial Public Class SplashLicClient150
    ''' </summary>
    Public Function CdProduct(ByVal vszCdProd As String, ByVal vnCdProd As Integer, ByVal vszCdLang As String) As Boolean Implements ISplashLicClient150.CdProduct
 	   Dim blRet As Boolean
-	   Dim PosX, PosY As Integer
-	   Dim MarginX, Ecart As Integer
-	   Dim MarginY As Integer
-	   Dim InitPosX As Integer
 	   gnCdProduct = vnCdProd
-	   MarginX = 10
-	   MarginY = 10
-	   Ecart = 0
-	   InitPosX = 0
 	   If gnCdProduct = 1 Then
 		   If vszCdLang = "FRA" Then
 			   ' The picture boxes are hidden in the designer and only hold images. Their Image is
